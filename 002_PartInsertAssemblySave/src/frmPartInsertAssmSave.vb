@@ -14,6 +14,14 @@ Public Class frmPartInsertAssmSave
         AddHandler Load, AddressOf frmPartInsertAssmSave_Load
     End Sub
 
+    Private Sub frmPartInsertAssmSave_Load(ByVal sender As Object, ByVal e As EventArgs)
+        ' Attaches to the running Renvonix Design; where none can be reached, rootObj stays
+        ' Nothing and btnInsert_Click does nothing.
+        On Error Resume Next
+        hook = CreateObject("ValreVo.AutomationHook")
+        rootObj = hook.Root
+    End Sub
+
     Private Sub btnInsert_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnInsert.Click
         ' Any failure jumps to Err_Handler, which clears the error and exits without a message, so
         ' the status label keeps the last step it showed.
