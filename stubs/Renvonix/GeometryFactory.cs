@@ -12,7 +12,7 @@ namespace Renvonix
     }
 
     /// <summary>
-    /// The 16 numbers of a 4x4 matrix, row by row.
+    /// The 16 numbers of a 4x4 matrix, as they were given.
     /// </summary>
     public class Transformation : IADTransformation
     {
