@@ -23,8 +23,7 @@ Public Class frmPartInsertAssmSave
     End Sub
 
     Private Sub btnInsert_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnInsert.Click
-        ' Any failure jumps to Err_Handler, which clears the error and exits without a message, so
-        ' the status label keeps the last step it showed.
+        ' Any failure jumps to Err_Handler, which shows the error in the status label and exits.
         On Error GoTo Err_Handler
         Dim Path As String
         Dim CreateNewAssembly As Boolean = True
@@ -91,6 +90,7 @@ Public Class frmPartInsertAssmSave
         End If
         Exit Sub
 Err_Handler:
+        lblStatus.Text = "Failed: " & Err.Description
         Err.Clear()
         Exit Sub
     End Sub

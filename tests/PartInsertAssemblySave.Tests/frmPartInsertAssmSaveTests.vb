@@ -80,6 +80,20 @@ Public Class frmPartInsertAssmSaveTests
     End Sub
 
     <Fact>
+    Public Sub ShowsTheErrorWhenTheSaveFails()
+        root.CreateEmptyAssembly("Gearbox")
+        File.WriteAllText("C:", "") ' a file stands where the save folder belongs
+        Try
+            Click("btnInsert")
+        Finally
+            File.Delete("C:")
+        End Try
+
+        Assert.StartsWith("Failed: ", Status())
+        Assert.True(form.Controls("btnInsert").Enabled)
+    End Sub
+
+    <Fact>
     Public Sub CloseClosesTheForm()
         Click("btnClose")
 
