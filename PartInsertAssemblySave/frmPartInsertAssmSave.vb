@@ -28,8 +28,8 @@ Public Class frmPartInsertAssmSave
         Dim Path As String
         Dim CreateNewAssembly As Boolean = True
         Dim objSessionAsmSess As IADAssemblySession
-        Dim objADOccurences As IADOccurrences
-        Dim objADOccurrence1 As IADOccurrence
+        Dim objADOccurrences As IADOccurrences
+        Dim objADRootOccurrence As IADOccurrence
         Dim arTransform() As Double
         Dim objGeomFact As IADGeometryFactory
         Dim objADTrans As IADTransformation
@@ -43,9 +43,8 @@ Public Class frmPartInsertAssmSave
                     objSessionAsmSess = objSession
                     CreateNewAssembly = False
                     lblStatus.Text = "Inserting Part into the Assembly..."
-                    objSession = objSessionAsmSess
-                    objADOccurrence1 = objSessionAsmSess.RootOccurrence
-                    objADOccurences = objADOccurrence1.Occurrences
+                    objADRootOccurrence = objSessionAsmSess.RootOccurrence
+                    objADOccurrences = objADRootOccurrence.Occurrences
                     objGeomFact = objSession.GeometryFactory
                     ' Sixteen entries form a 4x4 identity matrix (ones at 0, 5, 10 and 15), so the
                     ' new part sits at the assembly origin, unrotated.
@@ -67,7 +66,7 @@ Public Class frmPartInsertAssmSave
                     arTransform(14) = 0
                     arTransform(15) = 1
                     objADTrans = objGeomFact.CreateTransform(arTransform)
-                    objADOccurrence = objADOccurences.AddEmptyPart("BlockWithHole", False, objADTrans)
+                    objADOccurrence = objADOccurrences.AddEmptyPart("BlockWithHole", False, objADTrans)
                     DesignSession = objADOccurrence.DesignSession
                     ' CreateFeatures reads both DesignSession and objPartSession, so both must be
                     ' set before it runs.
